@@ -216,7 +216,7 @@ Public Class Form1
     ''' <summary>
     ''' Serves ckbx13, the Camera box.
     ''' </summary>
-    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles ckbx13.CheckedChanged
+    Private Sub ckbx13_CheckedChanged(sender As Object, e As EventArgs) Handles ckbx13.CheckedChanged
         If ckbx13.Checked Then
             Dim fso = CreateObject("Scripting.FileSystemObject")
             Dim file = fso.CreateTextFile("camera.ds")
@@ -386,10 +386,9 @@ Public Class Form1
 
 
     ''' <summary>
-    ''' Handles ckbx26, the Washington Post box, despite the ckbx25 name; ckbx25 is served by
-    ''' ckbx25_CheckedChanged_1.
+    ''' Serves ckbx26, the Washington Post box.
     ''' </summary>
-    Private Sub ckbx25_CheckedChanged(sender As Object, e As EventArgs) Handles ckbx26.CheckedChanged
+    Private Sub ckbx26_CheckedChanged(sender As Object, e As EventArgs) Handles ckbx26.CheckedChanged
         If ckbx26.Checked Then
             Dim fso = CreateObject("Scripting.FileSystemObject")
             Dim file = fso.CreateTextFile("washington.ds")
@@ -404,10 +403,9 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Serves ckbx25, the Music box. The plain name ckbx25_CheckedChanged belongs to the Washington
-    ''' Post handler.
+    ''' Serves ckbx25, the Music box.
     ''' </summary>
-    Private Sub ckbx25_CheckedChanged_1(sender As Object, e As EventArgs) Handles ckbx25.CheckedChanged
+    Private Sub ckbx25_CheckedChanged(sender As Object, e As EventArgs) Handles ckbx25.CheckedChanged
         If ckbx25.Checked Then
             Dim fso = CreateObject("Scripting.FileSystemObject")
             Dim file = fso.CreateTextFile("music.ds")
@@ -422,11 +420,9 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Handles ckbx32, the "Select All" box, not ckbx31; the handler for ckbx31 is
-    ''' ckbx31_CheckedChanged_1. Handlers bind through the Handles clause, so the method name says
-    ''' nothing about which box it serves.
+    ''' Serves ckbx32, the "Select All" box.
     ''' </summary>
-    Private Sub ckbx31_CheckedChanged(sender As Object, e As EventArgs) Handles ckbx32.CheckedChanged
+    Private Sub ckbx32_CheckedChanged(sender As Object, e As EventArgs) Handles ckbx32.CheckedChanged
         If ckbx32.Checked Then
             Dim fso = CreateObject("Scripting.FileSystemObject")
             ' all.ds is written before any app box changes. If one of the per-app handlers below
@@ -577,7 +573,7 @@ Public Class Form1
     ''' <summary>
     ''' Serves ckbx31, the Amazon Alexa box.
     ''' </summary>
-    Private Sub ckbx31_CheckedChanged_1(sender As Object, e As EventArgs) Handles ckbx31.CheckedChanged
+    Private Sub ckbx31_CheckedChanged(sender As Object, e As EventArgs) Handles ckbx31.CheckedChanged
         If ckbx31.Checked Then
             Dim fso = CreateObject("Scripting.FileSystemObject")
             Dim file = fso.CreateTextFile("alexa.ds")
